@@ -18,8 +18,8 @@ Module ModuleStartParameterAcquisition
             If CursorCntr = 0 Then
 
                 ExecutePathFileName = RightParameter
-                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, "\") - 1)
-                ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, "\"))
+                ExecutePathName = Left(ExecutePathFileName, InStrRev(ExecutePathFileName, IO.Path.DirectorySeparatorChar) - 1)
+                ExecuteFileName = Right(ExecutePathFileName, Len(ExecutePathFileName) - InStrRev(ExecutePathFileName, IO.Path.DirectorySeparatorChar))
                 ExecuteBaseName = Left(ExecuteFileName, InStrRev(ExecuteFileName, ".") - 1)
 
                 ' Built on the first pass so the help and unknown-switch dialogs for later

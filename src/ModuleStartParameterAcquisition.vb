@@ -42,8 +42,8 @@ Module ModuleStartParameterAcquisition
 
             Else
 
-                ' Help and form-reset switches match in any case. /LogOut, /LogDebugOut and
-                ' /LogDumpOut match only in their exact case.
+                ' Help and form-reset switches match in any case. /LogOut, /LogDebugOut,
+                ' /LogDumpOut and /DebugOut0 to /DebugOut9 match only in their exact case.
                 UpperCaseArgument = UCase(RightParameter)
 
                 ' Help ends the process at once, so switches after it are skipped. Colour
@@ -78,6 +78,12 @@ Module ModuleStartParameterAcquisition
                 ElseIf "/LogDumpOut" = RightParameter Then
 
                     LogDumpOutFlag = True
+
+                ElseIf RightParameter Like "/DebugOut#" Then
+
+                    ' /DebugOut0 to /DebugOut9 turn on that numbered log, in their exact case.
+                    If DebugOutFlag Is Nothing Then LogDebugNumberOutPreParation(CURRENT_PROCEDURE_NAME)
+                    DebugOutFlag(CInt(Right(RightParameter, 1))) = True
 
                 ElseIf Left(UCase(RightParameter), 14) = UCase("/CustomColor1=") Then
 

@@ -60,10 +60,10 @@ Module ModuleLogDumpOut
                 Dim ExePath As String = ""
                 Dim ExeFile As String = ""
 
-                ' Splits at the last backslash. For example, "C:\Tools\App.exe" gives
+                ' Splits at the last separator. For example, "C:\Tools\App.exe" gives
                 ' "C:\Tools" with no trailing separator, and "App.exe".
-                ExePath = Left(ExecutePathName, InStrRev(ExecutePathName, "\") - 1)
-                ExeFile = Right(ExecutePathName, Len(ExecutePathName) - InStrRev(ExecutePathName, "\"))
+                ExePath = Left(ExecutePathName, InStrRev(ExecutePathName, IO.Path.DirectorySeparatorChar) - 1)
+                ExeFile = Right(ExecutePathName, Len(ExecutePathName) - InStrRev(ExecutePathName, IO.Path.DirectorySeparatorChar))
 
                 hLogDumpOutFile.Write("--------------  ----------------------------------------------------------------" & vbCrLf)
                 hLogDumpOutFile.Write("   LogPathName  " & FuncFolderResolution(CURRENT_PROCEDURE_NAME, LogDumpOutPathName, "", 18, 2) & vbCrLf)

@@ -79,6 +79,11 @@ Public Class FormMain
 
         Clipboard.SetText(ClipBoardData)
 
+        Dim LogData As String = ColorNameIndex & "  " & ColorNameTarget & "  " & ClipBoardData
+        Call LogOut(ThisModuleName, LogData)
+        Call LogDebugOut(ThisModuleName, LogData)
+        Call LogDumpOut(ThisModuleName, LogData)
+
         ' FormWait2 shows ClipBoardData, counts down, closes and shows FormMain again.
         Me.Hide()
         FormWait2.Show()
@@ -86,12 +91,19 @@ Public Class FormMain
     End Sub
 
     Private Sub FormMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        Dim ThisModuleName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
 
         My.Settings.FormMain_Left = Me.Left
         My.Settings.FormMain_Top = Me.Top
         My.Settings.FormMain_Width = Me.Width
         My.Settings.FormMain_Height = Me.Height
         My.Settings.Save()
+
+        Call LogDebugNumberOut(ThisModuleName, 4, "Line " & FuncCurrentLineNumberGet() & "  Before LogDebugNumberFooter(" & ThisModuleName & ")")
+        Call LogDumpOut(ThisModuleName, "End Of Log")
+
+        ' Writes the End banners and ends the program, so it comes last.
+        Call LogDebugNumberFooter(ThisModuleName)
 
     End Sub
 

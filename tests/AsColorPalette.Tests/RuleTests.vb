@@ -15,6 +15,14 @@ Public Class RuleTests
         Return Directory.GetFiles(Desktop)
     End Function
 
+    ''' <summary>Points the numbered logs at a new temporary folder, with their arrays prepared anew.</summary>
+    Private Shared Function NewNumberedLogFolder() As String
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "AsColorPaletteLog" & Guid.NewGuid.ToString("N"))).FullName
+        DebugOutPathName = Folder
+        LogDebugNumberOutPreParation("Test")
+        Return Folder
+    End Function
+
     <Fact>
     Public Sub ColorNameRgbSplitReadsNamesHexAndRgb()
         ColorNameRgbSplit("Test", "Red", 114)
@@ -106,10 +114,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LogDebugNumberOutWritesItsHeaderOncePerNewFileWithItsOwnBannerWidth()
-        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "AsColorPaletteLog" & Guid.NewGuid.ToString("N"))).FullName
-        DebugOutPathName = Folder
+        Dim Folder As String = NewNumberedLogFolder()
         Try
-            LogDebugNumberOutPreParation("Test")
             DebugOutFlag(4) = True
             DebugOutFlag(0) = True
             LogDebugNumberOut("Test", 4, "one")
@@ -138,10 +144,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LogDebugNumberHeaderFooterOutPadsTheCallerToTheNextFourColumns()
-        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "AsColorPaletteLog" & Guid.NewGuid.ToString("N"))).FullName
-        DebugOutPathName = Folder
+        Dim Folder As String = NewNumberedLogFolder()
         Try
-            LogDebugNumberOutPreParation("Test")
             DebugOutFileName(9) = "padding.txt"
             LogDebugNumberHeaderFooterOut(StrDup(20, "a"), 9, "twenty")
             LogDebugNumberHeaderFooterOut(StrDup(21, "b"), 9, "twenty-one")

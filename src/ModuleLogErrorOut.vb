@@ -73,7 +73,7 @@ Module ModuleLogErrorOut
             Dim e As Exception = ex
             DialogMessage = " ■ ModuleName = " & CURRENT_PROCEDURE_NAME & " LineNumber = 59" & vbCrLf _
                             & e.Message
-            Call LogErrorOut(CURRENT_PROCEDURE_NAME, DialogMessage)
+            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
             End
         End Try
 

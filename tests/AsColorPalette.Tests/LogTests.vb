@@ -69,4 +69,17 @@ Public Class LogTests
         Assert.Equal("**********  End Of Log         " & StrDup(121, "*"), Lines.Last)
     End Sub
 
+    <Fact>
+    Public Sub AnErrorLogThatCannotBeWrittenShowsTheErrorAndEnds()
+        Using Palette As New PaletteProcess
+            Directory.Delete(Palette.Desktop)
+            Palette.Start("/DebugOut4")
+            Palette.Copy(114)
+            Dim Text As String = Palette.AnswerDialog()
+            Assert.Contains("ModuleName = LogErrorOut", Text)
+            Assert.Contains(Palette.Desktop, Text)
+            Palette.WaitEnd()
+        End Using
+    End Sub
+
 End Class

@@ -13,6 +13,7 @@ Module ModuleColorNameRgbSplit
             DialogMessage = "モジュール " & ThisModuleName & vbCrLf & vbCrLf & "引数の 色名 が空白です。" & vbCrLf & vbCrLf & "    SourceColorName '" & SorceColorName & "'" & vbCrLf & vbCrLf & "終了します。"
             DialogAnswer = MsgBox((DialogMessage), MsgBoxStyle.Exclamation, DialogTitle)
             FormMain.Close()
+            Exit Sub
 
         End If
 

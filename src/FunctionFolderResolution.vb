@@ -30,7 +30,7 @@ Module FunctionFolderResolution
 
         ' UNC path: the first line is "\\server". The rest keeps its leading backslash, so
         ' "\\srv\a\b" gives "\\srv", then "\a", then "\b".
-        If Left(PathName, 2) = "\\" Then
+        If Left(PathName, 2) = "\\" And InStr(3, PathName, "\") <> 0 Then
             ReturnName = HeadTitle & Left(PathName, InStr(3, PathName, "\") - 1) & vbCrLf
             PathName = Right(PathName, Len(PathName) - InStr(3, PathName, "\") + 1)
         Else

@@ -30,7 +30,7 @@ Module ModuleStartParameterAcquisition
                               & vbCrLf _
                               & " 起動パラメータ" & vbCrLf _
                               & vbCrLf _
-                              & "     " & ExecuteFileName & ".exe [ /F ] [ /H ] " & vbCrLf _
+                              & "     " & ExecuteFileName & " [ /F ] [ /H ] " & vbCrLf _
                               & vbCrLf _
                               & "     /F  または  /FormPositionReset" & vbCrLf _
                               & vbCrLf _

@@ -72,6 +72,7 @@ Module ModuleLogDebugNumberOut
         Dim LenToPartition As Integer = 4 - (Len(CallModule) Mod 4)
 
         If DebugOutFlag(DebugNumber) Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
             ' A new file is started when the remembered file is no longer on disk or its name
             ' lacks today's date. Logging that passes midnight therefore moves to a fresh file

@@ -15,6 +15,7 @@ Module ModuleLogDebugOut
         ModuleName = System.Reflection.MethodInfo.GetCurrentMethod().Name
 
         If DebugOutFlag Or LogDebugOutFlag Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
             ' The name is fixed at the first write and reused for the whole run. Unlike the
             ' numbered logs, it does not roll over to a new date.

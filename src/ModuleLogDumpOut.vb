@@ -91,7 +91,7 @@ Module ModuleLogDumpOut
                 hLogDumpOutFile.Write("==============  ============  ================================== End Of Log ====" & vbCrLf)
             Else
 
-                hLogDumpOutFile.Write(Format(Now, "yyyy/MM/dd") & " " & DayOfWeek & "  " &
+                hLogDumpOutFile.Write(Format(Now, "yyyy/MM/dd") & " " & Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US")) & "  " &
                                     DateTime.Now.ToString("HH:mm:ss.fff") & "  " &
                                     LogDumpData & vbCrLf)
             End If

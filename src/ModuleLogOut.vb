@@ -15,6 +15,7 @@ Module ModuleLogOut
         ' /LogOut を起動パラメータで指定されたとき フラグ LogOutFlag が True となっている
         ' ================================================================================
         If LogOutFlag Then
+            DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
             ' The name is fixed on the first call, as ProgramTitle then "yyyy_MM_dd  ddd
             ' HH_mm_ss LogOut.txt". Later calls append to it.

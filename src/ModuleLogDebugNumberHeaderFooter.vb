@@ -1,8 +1,8 @@
 Module ModuleLogDebugNumberHeaderFooter
 
     ''' <summary>
-    ''' Evaluated once when the module is initialised. The en-US culture keeps the weekday
-    ''' abbreviation in English whatever the user's locale is.
+    ''' Set again before each timestamped line, so a run past midnight shows the new weekday. The
+    ''' en-US culture keeps the weekday abbreviation in English whatever the user's locale is.
     ''' </summary>
     Dim DayOfWeek As String = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
 
@@ -165,25 +165,26 @@ Module ModuleLogDebugNumberHeaderFooter
             Try
                 ' The file is reopened and closed for every line. DebugOutOverWriteFlag is the
                 ' StreamWriter append argument, so True adds to an existing file.
-                Dim WriteStream As New IO.StreamWriter(DebugOutPathName & "\" & DebugOutFileName(DebugNumber), DebugOutOverWriteFlag, System.Text.Encoding.GetEncoding("Shift_jis"))
-                ' Pads the caller name to the next multiple of 4 and always adds at least one
-                ' space. A 20-character name gets 4 spaces and a 21-character name gets 3, both
-                ' reaching column 24.
-                Dim LenToPartition As Integer = 4 - (Len(CallModule) Mod 4)
+                Using WriteStream As New IO.StreamWriter(DebugOutPathName & "\" & DebugOutFileName(DebugNumber), DebugOutOverWriteFlag, System.Text.Encoding.GetEncoding("Shift_jis"))
+                    ' Pads the caller name to the next multiple of 4 and always adds at least one
+                    ' space. A 20-character name gets 4 spaces and a 21-character name gets 3, both
+                    ' reaching column 24.
+                    Dim LenToPartition As Integer = 4 - (Len(CallModule) Mod 4)
 
-                If DebugOutData = "" Then
-                    WriteStream.Write(vbCrLf)
-                ElseIf InStr(DebugOutData, BeginningOfLogData) Then
-                    WriteStream.Write(DebugOutData + vbCrLf)
-                ElseIf DebugOutData = FuncCharacterRepeat(ModuleName, Left(DebugOutData, 1), Len(DebugOutData)) Then
-                    WriteStream.Write(DebugOutData + vbCrLf)
-                Else
-                    ' Timestamped line: date, English weekday, time to milliseconds, padded caller
-                    ' name, then the data.
-                    WriteStream.Write(Format(Now, "yyyy/MM/dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH:mm:ss.fff") + "  " + CallModule + Space(LenToPartition) + "  " + DebugOutData + vbCrLf)
-                End If
+                    If DebugOutData = "" Then
+                        WriteStream.Write(vbCrLf)
+                    ElseIf InStr(DebugOutData, BeginningOfLogData) Then
+                        WriteStream.Write(DebugOutData + vbCrLf)
+                    ElseIf DebugOutData = FuncCharacterRepeat(ModuleName, Left(DebugOutData, 1), Len(DebugOutData)) Then
+                        WriteStream.Write(DebugOutData + vbCrLf)
+                    Else
+                        ' Timestamped line: date, English weekday, time to milliseconds, padded caller
+                        ' name, then the data.
+                        DayOfWeek = Now.ToString("ddd", System.Globalization.CultureInfo.CreateSpecificCulture("en-US"))
+                        WriteStream.Write(Format(Now, "yyyy/MM/dd") + "  " + DayOfWeek + "  " + Date.Now.ToString("HH:mm:ss.fff") + "  " + CallModule + Space(LenToPartition) + "  " + DebugOutData + vbCrLf)
+                    End If
 
-                WriteStream.Close()
+                End Using
             Catch ex As Exception
 
                 ' The failure context is logged field by field and closed with a blank line. The

@@ -6,12 +6,12 @@ Module ModuleColorNameRgbSplit
     ''' Parses a color name or #hex and fills the shared HtmlColor, RgbColor and ColorStruct values.
     ''' On failure it shows a message and closes FormMain.
     ''' </summary>
-    Public Sub ColorNameRgbSplit(ByVal CallModle As String, ByVal SorceColorName As String, ByVal ButtonNumber As Integer)
+    Public Sub ColorNameRgbSplit(ByVal CallModule As String, ByVal SourceColorName As String, ByVal ButtonNumber As Integer)
         Dim ThisModuleName As String = System.Reflection.MethodBase.GetCurrentMethod.Name
 
-        If SorceColorName = "" Then
-            DialogMessage = "モジュール " & ThisModuleName & vbCrLf & vbCrLf & "引数の 色名 が空白です。" & vbCrLf & vbCrLf & "    SourceColorName '" & SorceColorName & "'" & vbCrLf & vbCrLf & "終了します。"
-            DialogAnswer = MsgBox((DialogMessage), MsgBoxStyle.Exclamation, DialogTitle)
+        If SourceColorName = "" Then
+            DialogMessage = "モジュール " & ThisModuleName & vbCrLf & vbCrLf & "引数の 色名 が空白です。" & vbCrLf & vbCrLf & "    SourceColorName '" & SourceColorName & "'" & vbCrLf & vbCrLf & "終了します。"
+            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
             FormMain.Close()
             Exit Sub
 
@@ -28,7 +28,7 @@ Module ModuleColorNameRgbSplit
 
 
         Try
-            ColorStruct = ColorTranslator.FromHtml(SorceColorName)
+            ColorStruct = ColorTranslator.FromHtml(SourceColorName)
 
             ' Alpha is dropped, so "Red" gives "#FF0000".
             HtmlColor = String.Format("#{0:X2}{1:X2}{2:X2}", ColorStruct.R, ColorStruct.G, ColorStruct.B)
@@ -40,8 +40,8 @@ Module ModuleColorNameRgbSplit
             RgbColor = Right("  " & ColorStructRed, 3) & "," & Right("  " & ColorStructGreen, 3) & "," & Right("  " & ColorStructBlue, 3)
 
         Catch ex As System.Exception
-            DialogMessage = "ModuleName = " & ThisModuleName & vbCrLf & vbCrLf & "      ButtonNo, = " & ButtonNumber.ToString & vbCrLf & vbCrLf & "    ColorName = '" & SorceColorName & "'" & vbCrLf & vbCrLf & ex.Message
-            DialogAnswer = MsgBox((DialogMessage), MsgBoxStyle.Exclamation, DialogTitle)
+            DialogMessage = "ModuleName = " & ThisModuleName & vbCrLf & vbCrLf & "      ButtonNo, = " & ButtonNumber.ToString & vbCrLf & vbCrLf & "    ColorName = '" & SourceColorName & "'" & vbCrLf & vbCrLf & ex.Message
+            DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
             FormMain.Close()
 
         End Try

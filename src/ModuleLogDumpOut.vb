@@ -87,7 +87,7 @@ Module ModuleLogDumpOut
 
 
             ' Only the exact text "End Of Log" writes the closing banner, with no timestamp.
-            If CBool(LogDumpData = "End Of Log") Then
+            If LogDumpData = "End Of Log" Then
                 hLogDumpOutFile.Write("==============  ============  ================================== End Of Log ====" & vbCrLf)
             Else
 

@@ -25,8 +25,6 @@ Module ModuleLogErrorOut
 
         If LogErrorOutFileName = "" Then
 
-            LogErrorOutPathName = LogErrorOutPathName
-
             LogErrorOutFileName = DialogTitlePrefix & ProgramTitle _
                             & " " & CURRENT_PROCEDURE_NAME _
                             & " " & ComputerName _
@@ -70,9 +68,8 @@ Module ModuleLogErrorOut
             hLogErrorOutFile.Close()
 
         Catch ex As Exception
-            Dim e As Exception = ex
             DialogMessage = " ■ ModuleName = " & CURRENT_PROCEDURE_NAME & " LineNumber = 59" & vbCrLf _
-                            & e.Message
+                            & ex.Message
             DialogAnswer = MsgBox(DialogMessage, MsgBoxStyle.Exclamation, DialogTitle)
             End
         End Try

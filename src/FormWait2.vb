@@ -69,9 +69,9 @@ Public Class FormWait2
     Private Sub Timer1Sec_Tick(sender As Object, e As EventArgs) Handles Timer1Sec.Tick
         Dim ThisModuleName As String = ThisFormName & "." & MethodBase.GetCurrentMethod.Name
 
-        ' Adds the timer Interval of 200 on each tick, so WaitCount approximates elapsed
+        ' Adds the timer Interval (200) on each tick, so WaitCount approximates elapsed
         ' milliseconds.
-        WaitCount = WaitCount + 200
+        WaitCount = WaitCount + Timer1Sec.Interval
 
         ' Whole seconds divide to "1" or "0", so ".0" is appended. For example, WaitCount 1000
         ' shows "1.0 Sec" and 1200 shows "0.8 Sec".

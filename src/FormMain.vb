@@ -60,7 +60,7 @@ Public Class FormMain
         ' The fore colour is split first, so HtmlColor, RgbColor and ColorStruct end with the
         ' button's own colour.
         Call ColorNameRgbSplit(ThisModuleName, ForeColorName, Number)
-        Dim ForeAlphe As String = ColorStruct.A.ToString
+        Dim ForeAlpha As String = ColorStruct.A.ToString
         Call ColorNameRgbSplit(ThisModuleName, ColorNameTarget, Number)
 
         ' The format is stored as typed after /ClipBoardFormat=, so hex and rgb match in any case.
@@ -73,7 +73,7 @@ Public Class FormMain
                 ClipBoardData = My.Settings.ClipBoardFormat
                 ClipBoardData = Replace(ClipBoardData, "BackAlphe", ColorStruct.A.ToString)
                 ClipBoardData = Replace(ClipBoardData, "BackName", ColorNameTarget)
-                ClipBoardData = Replace(ClipBoardData, "ForeAlphe", ForeAlphe)
+                ClipBoardData = Replace(ClipBoardData, "ForeAlphe", ForeAlpha)
                 ClipBoardData = Replace(ClipBoardData, "ForeName", ForeColorName)
         End Select
 
